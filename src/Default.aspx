@@ -95,7 +95,7 @@
 
         function searchPasswordOrHost(ctrl, args) {
             setTimeout('performHighlight();', 50);
-            var SearchboxValue = getMenuSearchBoxValue();
+            var SearchboxValue = getSearchBoxValue();
 
             if ((SearchboxValue.toUpperCase().substring(0, 2) == 'P ' && SearchboxValue.substring(2, 255) != '') || (SearchboxValue.toUpperCase().substring(0, 2) == 'H ' && SearchboxValue.substring(2, 255) != '')) {
                 if (SearchboxValue.toUpperCase().substring(0, 2) == 'P ') {
@@ -555,6 +555,11 @@
                     $('#UserNameButtonDiv').hide();
                 }   
          <%End If%>        
+
+         function dismissNotificationClicked(NotificationID) {
+             document.getElementById('NotificationID').value = NotificationID;
+             __doPostBack('ProcessClearNotificationsButton', '');
+         }
 
         </script>
     </telerik:RadCodeBlock>

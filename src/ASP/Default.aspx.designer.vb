@@ -572,7 +572,7 @@ Namespace ASP
         <DebuggerNonUserCode()>
         Private Function BuildSearchbox() As RadSearchBox
             Dim searchBox As New RadSearchBox()
-            Searchbox = searchBox
+            Me.Searchbox = searchBox
             searchBox.ApplyStyleSheetSkin(Me)
             searchBox.ID = "Searchbox"
             searchBox.Width = New WebControls.Unit(280.0, WebControls.UnitType.Pixel)
@@ -1530,8 +1530,8 @@ Namespace ASP
         End Function
 
         <DebuggerNonUserCode()>
-        Private Function BuildShellFrame() As HtmlIframe
-            Dim frame As New HtmlIframe()
+        Private Function BuildShellFrame() As HtmlGenericControl
+            Dim frame As New HtmlGenericControl("iframe")
             shell_frame = frame
             frame.ID = "shell_frame"
             CType(frame, IAttributeAccessor).SetAttribute("name", "shell_frame")
