@@ -48,7 +48,6 @@ End Class
 ''' <summary>A control that keeps its settings and draws nothing.</summary>
 Public MustInherit Class RadManager
     Inherits WebControl
-    Public Property Skin As String
 
     Protected Overrides Sub Render(writer As HtmlTextWriter)
     End Sub
@@ -56,6 +55,7 @@ End Class
 
 Public Class RadWindowManager
     Inherits RadManager
+    Public Property Skin As String
     Public Property VisibleStatusbar As Boolean
     Public Property Modal As Boolean
     Public Property Behaviors As WindowBehaviors
@@ -164,7 +164,6 @@ Public Class RadMenuItemGroupSettings
     Public Property ExpandDirection As ExpandDirection
 End Class
 
-''' <summary>The child controls of a menu or menu item, its items among them.</summary>
 Public Class RadMenuItemCollection
     Inherits ControlCollection
 
@@ -173,12 +172,9 @@ Public Class RadMenuItemCollection
     End Sub
 End Class
 
-Public Class RadMenuItem
+''' <summary>A div whose child controls, its items among them, are its Items.</summary>
+Public MustInherit Class RadMenuItemOwner
     Inherits WebControl
-    Public Property ItemTemplate As ITemplate
-    Public Property Value As String
-    Public Property ImageUrl As String
-    Public ReadOnly Property GroupSettings As New RadMenuItemGroupSettings()
 
     Public Sub New()
         MyBase.New(HtmlTextWriterTag.Div)
@@ -193,6 +189,14 @@ Public Class RadMenuItem
     Protected Overrides Function CreateControlCollection() As ControlCollection
         Return New RadMenuItemCollection(Me)
     End Function
+End Class
+
+Public Class RadMenuItem
+    Inherits RadMenuItemOwner
+    Public Property ItemTemplate As ITemplate
+    Public Property Value As String
+    Public Property ImageUrl As String
+    Public ReadOnly Property GroupSettings As New RadMenuItemGroupSettings()
 
     Protected Overrides Sub CreateChildControls()
         If ItemTemplate IsNot Nothing Then ItemTemplate.InstantiateIn(Me)
@@ -210,7 +214,7 @@ Public Class RadMenuItem
 End Class
 
 Public Class RadMenu
-    Inherits WebControl
+    Inherits RadMenuItemOwner
     Public Property EnableEmbeddedSkins As Boolean
     Public Property Skin As String
     Public ReadOnly Property ExpandAnimation As New AnimationSettings()
@@ -220,20 +224,6 @@ Public Class RadMenu
     Public Property Flow As ItemFlow
     Public Property EnableImagePreloading As Boolean
     Public Property ClickToOpen As Boolean
-
-    Public Sub New()
-        MyBase.New(HtmlTextWriterTag.Div)
-    End Sub
-
-    Public ReadOnly Property Items As RadMenuItemCollection
-        Get
-            Return Controls
-        End Get
-    End Property
-
-    Protected Overrides Function CreateControlCollection() As ControlCollection
-        Return New RadMenuItemCollection(Me)
-    End Function
 End Class
 
 Public Class RadListViewDataItem
