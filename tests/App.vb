@@ -4,7 +4,7 @@ Public Class App
     Private ReadOnly client As New HttpClient(New HttpClientHandler With {.CookieContainer = New CookieContainer()}) With {.BaseAddress = New Uri(Address)}
 
     Public Shared Function NewUserID() As String
-        Return "Passwordstate\" & Guid.NewGuid().ToString("N")
+        Return "CORP\" & Guid.NewGuid().ToString("N")
     End Function
 
     ''' <summary>Signs in through the sign-in stand-in, whose fields fill the session.</summary>

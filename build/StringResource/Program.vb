@@ -1,5 +1,3 @@
-Imports System.IO
-
 ' Writes a page's literal text as ASP.NET's compiler keeps it: a .res file holding one Win32 resource
 ' of type 0xFEB, name 101, which App.vbproj compiles into App.dll (Win32Resource).
 Module Program
