@@ -13,5 +13,5 @@ pkill -f fastcgi-mono-server4 && while pgrep -f fastcgi-mono-server4 > /dev/null
 [ -f /tmp/app-nginx.pid ] && nginx -p "$PWD/" -c nginx.conf -s stop 2>/dev/null && sleep 0.5
 nohup fastcgi-mono-server4 --applications=/:"$PWD/src" --socket=tcp:127.0.0.1:9000 > /tmp/app-fastcgi.log 2>&1 &
 nginx -p "$PWD/" -c nginx.conf
-for i in $(seq 60); do curl -sf -o /dev/null http://127.0.0.1:8080/SignIn.axd && break || sleep 1; done
+for i in $(seq 60); do curl -sf -o /dev/null http://127.0.0.1:8080/SignIn.axd && break || sleep 1; [ $i -lt 60 ] || { echo "The app did not answer: see /tmp/app-fastcgi.log" >&2; exit 1; }; done
 echo "Serving http://127.0.0.1:8080/ - sign in at http://127.0.0.1:8080/SignIn.axd?UserID=..."

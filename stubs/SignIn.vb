@@ -1,5 +1,5 @@
 ' Stand-in for the larger program's sign-in, which fills the session the home page reads.
-' Copies each field it is given, query string or form, into the session, then goes to the home page.
+' Starts the session afresh, copies each field it is given, query string or form, into it, then goes to the home page.
 Public Class SignIn
     Implements IHttpHandler, System.Web.SessionState.IRequiresSessionState
 
@@ -10,6 +10,7 @@ Public Class SignIn
     End Property
 
     Public Sub ProcessRequest(context As HttpContext) Implements IHttpHandler.ProcessRequest
+        context.Session.Clear()
         For Each fields As NameValueCollection In {context.Request.QueryString, context.Request.Form}
             For Each name As String In fields
                 context.Session(name) = fields(name)

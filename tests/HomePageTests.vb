@@ -46,7 +46,7 @@ Public Class HomePageTests
     Public Sub GivesTheEmergencyAccessAccountNoPreferencesScript()
         app.SignIn(New Dictionary(Of String, String) From {{"UserID", "Passwordstate\EmergencyAccess"}, {"PreferencesHidden", "True"}})
         Assert.DoesNotContain("var PreferencesHidden", app.GetPage("Default.aspx"))
-        app.SignIn(New Dictionary(Of String, String) From {{"UserID", "CORP\jane"}})
+        app.SignIn(New Dictionary(Of String, String) From {{"UserID", "CORP\jane"}, {"PreferencesHidden", "True"}})
         Assert.Contains("var PreferencesHidden = 'True';", app.GetPage("Default.aspx"))
     End Sub
 End Class

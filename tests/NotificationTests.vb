@@ -64,5 +64,7 @@ Public Class NotificationTests
         Dim page As String = app.GetPage("Default.aspx")
         Assert.Contains("<span id=""UserName"" style=""padding-right: 25px;"">" & userID & "</span>", page)
         Assert.Contains("<span id=""BuildLabel"">8215</span>", page)
+        app.SignIn(New Dictionary(Of String, String) From {{"UserID", otherUserID}})
+        Assert.Contains("<span id=""BuildLabel""></span>", app.GetPage("Default.aspx"))
     End Sub
 End Class
