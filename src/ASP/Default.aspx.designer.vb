@@ -1601,11 +1601,11 @@ Namespace ASP
             image.ID = "NotificationImage"
             image.BorderWidth = New WebControls.Unit(0.0, WebControls.UnitType.Pixel)
             CType(image, IAttributeAccessor).SetAttribute("style", "margin-top: 3px; width: 16px; height: 16px; margin-right: 7px;")
-            AddHandler image.DataBinding, AddressOf Me.__DataBinding__control95
+            AddHandler image.DataBinding, AddressOf Me.BindNotificationImage
             Return image
         End Function
 
-        Public Sub __DataBinding__control95(sender As Object, e As EventArgs)
+        Public Sub BindNotificationImage(sender As Object, e As EventArgs)
             Dim dataItemContainer As RadListViewDataItem
             Dim target As WebControls.Image = CType(sender, WebControls.Image)
             dataItemContainer = CType(target.BindingContainer, RadListViewDataItem)
@@ -1618,11 +1618,11 @@ Namespace ASP
             literal.TemplateControl = Me
             literal.SetStaticString(0, vbCrLf & Space(36) & "</td>" & vbCrLf & Space(36) & "<td class=""Notifications"" style=""width: 100%;"">" & vbCrLf & Space(40))
             literal.SetStaticString(1, vbCrLf & Space(40) & "&nbsp;" & vbCrLf & Space(40))
-            AddHandler literal.DataBinding, AddressOf Me.__DataBind__control96
+            AddHandler literal.DataBinding, AddressOf Me.BindNotificationText
             Return literal
         End Function
 
-        Public Sub __DataBind__control96(sender As Object, e As EventArgs)
+        Public Sub BindNotificationText(sender As Object, e As EventArgs)
             Dim dataItemContainer As RadListViewDataItem
             Dim target As DataBoundLiteralControl = CType(sender, DataBoundLiteralControl)
             dataItemContainer = CType(target.BindingContainer, RadListViewDataItem)
@@ -1638,11 +1638,11 @@ Namespace ASP
             button.Text = "Click to Action"
             button.CausesValidation = False
             CType(button, IAttributeAccessor).SetAttribute("style", "color: #ffffff; text-decoration: underline;")
-            AddHandler button.DataBinding, AddressOf Me.__DataBinding__control97
+            AddHandler button.DataBinding, AddressOf Me.BindNotificationAction
             Return button
         End Function
 
-        Public Sub __DataBinding__control97(sender As Object, e As EventArgs)
+        Public Sub BindNotificationAction(sender As Object, e As EventArgs)
             Dim dataItemContainer As RadListViewDataItem
             Dim target As WebControls.LinkButton = CType(sender, WebControls.LinkButton)
             dataItemContainer = CType(target.BindingContainer, RadListViewDataItem)
@@ -1662,11 +1662,11 @@ Namespace ASP
             button.Height = New WebControls.Unit(10.0, WebControls.UnitType.Pixel)
             CType(button, IAttributeAccessor).SetAttribute("Style", "border: none;")
             CType(button, IAttributeAccessor).SetAttribute("title", "Click to clear notification")
-            AddHandler button.DataBinding, AddressOf Me.__DataBinding__control98
+            AddHandler button.DataBinding, AddressOf Me.BindClearNotificationButton
             Return button
         End Function
 
-        Public Sub __DataBinding__control98(sender As Object, e As EventArgs)
+        Public Sub BindClearNotificationButton(sender As Object, e As EventArgs)
             Dim dataItemContainer As RadListViewDataItem
             Dim target As WebControls.ImageButton = CType(sender, WebControls.ImageButton)
             dataItemContainer = CType(target.BindingContainer, RadListViewDataItem)
