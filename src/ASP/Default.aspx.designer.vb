@@ -79,8 +79,7 @@ Namespace ASP
 
         <DebuggerNonUserCode()>
         Private Function BuildPageTitle() As HtmlTitle
-            Dim title As New HtmlTitle()
-            Return title
+            Return New HtmlTitle()
         End Function
 
         <DebuggerNonUserCode()>
@@ -259,9 +258,8 @@ Namespace ASP
             Dim head As New HtmlHead("head")
             Head1 = head
             head.ID = "Head1"
-            Dim faviconLink As HtmlLink = BuildFaviconLink()
             Dim parser As IParserAccessor = head
-            parser.AddParsedSubObject(faviconLink)
+            parser.AddParsedSubObject(BuildFaviconLink())
             parser.AddParsedSubObject(BuildStylesheetLink())
             parser.AddParsedSubObject(BuildMenuStylesheetLink())
             parser.AddParsedSubObject(BuildHomepageStylesheetLink())
@@ -1606,10 +1604,8 @@ Namespace ASP
         End Function
 
         Public Sub BindNotificationImage(sender As Object, e As EventArgs)
-            Dim dataItemContainer As RadListViewDataItem
             Dim target As WebControls.Image = CType(sender, WebControls.Image)
-            dataItemContainer = CType(target.BindingContainer, RadListViewDataItem)
-            target.ImageUrl = Convert.ToString(Me.Eval("NotificationImage").ToString(), CultureInfo.CurrentCulture)
+            target.ImageUrl = Me.Eval("NotificationImage").ToString()
         End Sub
 
         <DebuggerNonUserCode()>
@@ -1623,9 +1619,7 @@ Namespace ASP
         End Function
 
         Public Sub BindNotificationText(sender As Object, e As EventArgs)
-            Dim dataItemContainer As RadListViewDataItem
             Dim target As DataBoundLiteralControl = CType(sender, DataBoundLiteralControl)
-            dataItemContainer = CType(target.BindingContainer, RadListViewDataItem)
             target.SetDataBoundString(0, Convert.ToString(Me.Eval("Notification"), CultureInfo.CurrentCulture))
         End Sub
 
@@ -1643,9 +1637,7 @@ Namespace ASP
         End Function
 
         Public Sub BindNotificationAction(sender As Object, e As EventArgs)
-            Dim dataItemContainer As RadListViewDataItem
             Dim target As WebControls.LinkButton = CType(sender, WebControls.LinkButton)
-            dataItemContainer = CType(target.BindingContainer, RadListViewDataItem)
             target.OnClientClick = Convert.ToString("return processNotificationAction(""" + Me.Eval("NotificationType") + """); return false", CultureInfo.CurrentCulture)
         End Sub
 
@@ -1667,10 +1659,8 @@ Namespace ASP
         End Function
 
         Public Sub BindClearNotificationButton(sender As Object, e As EventArgs)
-            Dim dataItemContainer As RadListViewDataItem
             Dim target As WebControls.ImageButton = CType(sender, WebControls.ImageButton)
-            dataItemContainer = CType(target.BindingContainer, RadListViewDataItem)
-            target.OnClientClick = Convert.ToString(Me.Eval("NotificationID", "dismissNotificationClicked({0}); return false;"), CultureInfo.CurrentCulture)
+            target.OnClientClick = Me.Eval("NotificationID", "dismissNotificationClicked({0}); return false;")
         End Sub
 
         <DebuggerNonUserCode()>
